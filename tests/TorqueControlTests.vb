@@ -1,0 +1,24 @@
+Public Class TorqueControlTests
+    <Fact>
+    Public Sub TorqueSlider_ThenATick_ShowsTheTorqueRead()
+        Using b As New Bench(New TorqueControl.Form1)
+            b.Click("btn_initial")
+            b.AssertOneBox("AddMotor and InitMotor OK")
+            b.Slide("bar_wpos", 50)
+            Assert.Equal("50", b.Text("text_wpos"))
+            b.Tick()
+            Assert.Equal("50", b.Text("text_rpos"))
+            Assert.Equal(50, b.Item(Of TrackBar)("bar_rpos").Value)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Close_StopsAndClosesTheMotorAndShutsTheMasterDown()
+        Using b As New Bench(New TorqueControl.Form1)
+            b.Click("btn_initial")
+            b.Form.Close()
+            b.AssertOneBox("AddMotor and InitMotor OK")
+            Assert.NotEqual(0US, CPMotor.CPMotor_ShutdownMaster(0))
+        End Using
+    End Sub
+End Class
