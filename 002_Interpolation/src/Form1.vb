@@ -46,12 +46,12 @@ Public Class Form1
                     MessageBox.Show("CPMotor_CloseMotor " & (i + 1).ToString & " Error " & Ecode.ToString)
                 End If
             End If
-
-            Ecode = CPMotor.CPMotor_ShutdownMaster(Slot)
-            If Ecode <> 0 Then
-                MessageBox.Show("CPMotor_ShutdownMaster Error " & Ecode.ToString)
-            End If
         Next i
+
+        Ecode = CPMotor.CPMotor_ShutdownMaster(Slot)
+        If Ecode <> 0 Then
+            MessageBox.Show("CPMotor_ShutdownMaster Error " & Ecode.ToString)
+        End If
     End Sub
 
     Private Sub combo_slot_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles combo_slot.SelectedIndexChanged
