@@ -48,6 +48,14 @@ Friend Class Bench
         Assert.Matches("^" & pattern & "$", Assert.Single(Boxes))
     End Sub
 
+    ''' <summary>Presses Initial, then closes the window, which must show no box and leave the master down.</summary>
+    Public Sub InitialThenClose()
+        Click("btn_initial")
+        Form.Close()
+        AssertOneBox("AddMotor and InitMotor OK")
+        Assert.NotEqual(0US, CPMotor.CPMotor_ShutdownMaster(0))
+    End Sub
+
     Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Closer.Tick
         For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.GetType().Name.Contains("MessageBox")).ToList()
             Boxes.Add(CStr(box.GetType().GetField("msgbox_text", Hidden).GetValue(box)))

@@ -25,10 +25,7 @@ Public Class InterpolationTests
     <Fact>
     Public Sub Close_AfterInitial_ShutsDownWithoutAnError()
         Using b As New Bench(New Interpolation.Form1)
-            b.Click("btn_initial")
-            b.Form.Close()
-            b.AssertOneBox("AddMotor and InitMotor OK")
-            Assert.NotEqual(0US, CPMotor.CPMotor_ShutdownMaster(0))
+            b.InitialThenClose()
         End Using
     End Sub
 

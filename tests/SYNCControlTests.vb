@@ -48,10 +48,7 @@ Public Class SYNCControlTests
     <Fact>
     Public Sub Close_StopsAndClosesEveryMotorAndShutsTheMasterDown()
         Using b As New Bench(New SYNCControl.Form1)
-            b.Click("btn_initial")
-            b.Form.Close()
-            b.AssertOneBox("AddMotor and InitMotor OK")
-            Assert.NotEqual(0US, CPMotor.CPMotor_ShutdownMaster(0))
+            b.InitialThenClose()
         End Using
     End Sub
 

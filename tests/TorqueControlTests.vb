@@ -15,10 +15,7 @@ Public Class TorqueControlTests
     <Fact>
     Public Sub Close_StopsAndClosesTheMotorAndShutsTheMasterDown()
         Using b As New Bench(New TorqueControl.Form1)
-            b.Click("btn_initial")
-            b.Form.Close()
-            b.AssertOneBox("AddMotor and InitMotor OK")
-            Assert.NotEqual(0US, CPMotor.CPMotor_ShutdownMaster(0))
+            b.InitialThenClose()
         End Using
     End Sub
 End Class

@@ -29,10 +29,7 @@ Public Class VelocityControlTests
     <Fact>
     Public Sub Close_StopsAndClosesTheMotorAndShutsTheMasterDown()
         Using b As New Bench(New VelocityControl.Form1)
-            b.Click("btn_initial")
-            b.Form.Close()
-            b.AssertOneBox("AddMotor and InitMotor OK")
-            Assert.NotEqual(0US, CPMotor.CPMotor_ShutdownMaster(0))
+            b.InitialThenClose()
         End Using
     End Sub
 
