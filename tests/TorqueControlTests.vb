@@ -9,6 +9,12 @@ Public Class TorqueControlTests
             b.Tick()
             Assert.Equal("50", b.Text("text_rpos"))
             Assert.Equal(50, b.Item(Of TrackBar)("bar_rpos").Value)
+
+            ' The drive reports a torque past the bar's range of -100 to 100.
+            Assert.Equal(0US, CPMotor.CPMotor_PT_MotionMove(0, 1, 0, 150))
+            b.Tick()
+            Assert.Equal("150", b.Text("text_rpos"))
+            Assert.Equal(100, b.Item(Of TrackBar)("bar_rpos").Value)
         End Using
     End Sub
 

@@ -25,18 +25,16 @@ Partial Public Class Form1
 	End Sub
 
 	Private Sub Form1_Closed(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Closed
-		' Steps run as stop, close motor, then shut down the master. A failing step skips the
-		' rest.
+		' Steps run as stop, close motor, then shut down the master. A failing step is shown and
+		' the rest still run.
 		Dim ret As UInt16 = CPMotor.CPMotor_MotionStop(Slot, Id, 300)
 		If ret <> 0 Then
 			MessageBox.Show("CPMotor_MotionStop Error " + ret.ToString())
-			Return
 		End If
 
 		ret = CPMotor.CPMotor_CloseMotor(Slot, Id)
 		If ret <> 0 Then
 			MessageBox.Show("CPMotor_CloseMotor Error " + ret.ToString())
-			Return
 		End If
 
 		'Close the CAN com.
@@ -115,9 +113,8 @@ Partial Public Class Form1
 		Dim ret As UInt16 = CPMotor.CPMotor_PT_CurrentTorque(Slot, Id, pos)
 		If ret = 0 Then
 			Me.text_rpos.Text = pos.ToString()
-			' The bar accepts only -100 to 100, and a reading outside that range makes this setter
-			' throw.
-			Me.bar_rpos.Value = pos
+			' The bar accepts only -100 to 100, so a reading outside that range shows at its nearer end.
+			Me.bar_rpos.Value = Math.Max(Me.bar_rpos.Minimum, Math.Min(Me.bar_rpos.Maximum, pos))
 		End If
 	End Sub
 
