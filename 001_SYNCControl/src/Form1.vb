@@ -185,8 +185,11 @@ Public Class Form1
         bar_wpos2.Value = position(1) / 65536
         bar_wpos3.Value = position(2) / 65536
 
-        ' These lines run after the slider updates so the boxes show the exact positions read. Tag
-        ' still holds the value from the rounded slider step.
+        ' These lines run after the slider updates so the boxes, and Tag that Start Move sends,
+        ' hold the exact positions read rather than the rounded slider step.
+        text_wpos1.Tag = position(0)
+        text_wpos2.Tag = position(1)
+        text_wpos3.Tag = position(2)
         text_wpos1.Text = position(0).ToString
         text_wpos2.Text = position(1).ToString
         text_wpos3.Text = position(2).ToString
@@ -196,7 +199,7 @@ Public Class Form1
         Dim wpos(Max_Motor) As Int32
         Dim ret As UInt16
 
-        ' Tag is Nothing until a slider's ValueChanged runs, and it converts to 0 here. Both
+        ' Tag is Nothing until Initial or a slider sets it, and it converts to 0 here. Both
         ' arrays have four slots, but only the first three are sent, matching the count of 3.
         wpos(0) = text_wpos1.Tag
         wpos(1) = text_wpos2.Tag

@@ -1,8 +1,8 @@
 ' Stand-in for the CPMotor_DotNET motion library, its CAN master card and the servo drives on its bus,
 ' which cannot be had here. Written from the four programs' calls alone, with only the members they
 ' call. It keeps in memory, per slot, whether the master is up and which motor IDs are added and
-' initialised, and per motor its position, velocity and torque. Moves end at once; no fault or
-' warning is ever raised.
+' initialised, and per motor its position, velocity and torque. A drive keeps its position while the
+' master is down, as a real one does. Moves end at once; no fault or warning is ever raised.
 ' Return codes: 0 success, 1 master not up, 2 motor not added, 3 motor not initialised,
 ' 4 motor ID already added. A call that fails changes nothing.
 Public Class CPMotor
@@ -25,6 +25,8 @@ Public Class CPMotor
 
     ' The added motors by ID, for each slot whose master is up.
     Private Shared ReadOnly Masters As New Dictionary(Of Byte, Dictionary(Of Byte, Motor))
+    ' The last motor added for each slot and ID, whose position the drive still holds.
+    Private Shared ReadOnly Drives As New Dictionary(Of Integer, Motor)
 
     Private Shared Function Find(ByVal slot As Byte, ByVal id As Byte, ByRef found As Motor, Optional ByVal mustBeInitialised As Boolean = True) As UShort
         If Not Masters.ContainsKey(slot) Then Return MasterNotUp
@@ -54,7 +56,11 @@ Public Class CPMotor
     Public Shared Function CPMotor_AddMotor(ByVal slot As Byte, ByVal id As Byte, ByVal setting As Byte, ByVal cycle As UShort, ByVal motorType As Byte) As UShort
         If Not Masters.ContainsKey(slot) Then Return MasterNotUp
         If Masters(slot).ContainsKey(id) Then Return AlreadyAdded
-        Masters(slot).Add(id, New Motor)
+        Dim last As Motor = Nothing
+        Drives.TryGetValue(slot * 256 + id, last)
+        Dim m As New Motor With {.Position = If(last Is Nothing, 0, last.Position)}
+        Masters(slot).Add(id, m)
+        Drives(slot * 256 + id) = m
         Return 0
     End Function
 
