@@ -56,11 +56,12 @@ Public Class CPMotor
     Public Shared Function CPMotor_AddMotor(ByVal slot As Byte, ByVal id As Byte, ByVal setting As Byte, ByVal cycle As UShort, ByVal motorType As Byte) As UShort
         If Not Masters.ContainsKey(slot) Then Return MasterNotUp
         If Masters(slot).ContainsKey(id) Then Return AlreadyAdded
+        Dim drive = slot * 256 + id
         Dim last As Motor = Nothing
-        Drives.TryGetValue(slot * 256 + id, last)
+        Drives.TryGetValue(drive, last)
         Dim m As New Motor With {.Position = If(last Is Nothing, 0, last.Position)}
         Masters(slot).Add(id, m)
-        Drives(slot * 256 + id) = m
+        Drives(drive) = m
         Return 0
     End Function
 
