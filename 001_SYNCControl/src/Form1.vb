@@ -119,7 +119,7 @@ Public Class Form1
         Dim val As Byte = 0
 
         ' initial master
-        ret = CPMotor.CPMotor_InitMaster(CType(3, CPMotor.MASTERMODULE), Slot, Baud)
+        ret = CPMotor.CPMotor_InitMaster(CPMotor.MASTERMODULE.CP_CPCI7841_2CHONBOARD, Slot, Baud)
         If ret <> 0 Then
             MessageBox.Show("CPMotor_InitMaster Error " & ret.ToString)
             Return

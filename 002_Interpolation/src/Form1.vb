@@ -85,7 +85,7 @@ Public Class Form1
         Dim err As Byte = 0
         Dim Ecode As UShort
 
-        Ecode = CPMotor.CPMotor_InitMaster(CType(3, CPMotor.MASTERMODULE), Slot, Baud)
+        Ecode = CPMotor.CPMotor_InitMaster(CPMotor.MASTERMODULE.CP_CPCI7841_2CHONBOARD, Slot, Baud)
         If Ecode <> 0 Then
             MessageBox.Show("CPMotor_InitMaster Error " & Ecode.ToString)
             Return

@@ -76,7 +76,7 @@ Public Class Form1
 
     Private Sub btn_initial_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_initial.Click
         Dim er As UInt16
-        er = CPMotor.CPMotor_InitMaster(3, Slot, Baud)
+        er = CPMotor.CPMotor_InitMaster(CPMotor.MASTERMODULE.CP_CPCI7841_2CHONBOARD, Slot, Baud)
         If er <> 0 Then
             MessageBox.Show("CPMotor_InitMaster Error " & er.ToString())
             Exit Sub
