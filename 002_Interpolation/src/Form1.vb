@@ -141,8 +141,8 @@ Public Class Form1
     Private Sub btn_move_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn_move.Click
         Dim homemode(Max_Motor) As Byte
         Dim i, j As UShort
-        ' Each motor has a block of 100 entries: motor j+1 uses indices j*100 to j*100+99 (motor 3
-        ' uses 200 to 299). The literal 99 and 100 must change with Motor_Step.
+        ' Each motor has a block of Motor_Step entries: motor j+1 uses the block from index
+        ' j*Motor_Step (motor 3 uses 200 to 299).
         Dim pos(Motor_Step * 3) As Integer
         Dim Ecode As UShort
 
@@ -150,10 +150,10 @@ Public Class Form1
         homemode(1) = 0
         homemode(2) = 0
         For j = 0 To 2
-            For i = 0 To 99
+            For i = 0 To Motor_Step - 1
                 ' Every point of a block holds the same target: 10 for motor 1, 20 for motor 2, 30
                 ' for motor 3.
-                pos(j * 100 + i) = (j + 1) * 10
+                pos(j * Motor_Step + i) = (j + 1) * 10
             Next i
         Next j
 
