@@ -116,7 +116,7 @@ Public Class Form1
         Dim ret As UInt16
         Dim i As UInt16
         Dim position(Max_Motor) As Int32
-        Dim val As Byte = 0
+        Dim err As Byte = 0
 
         ' initial master
         ret = CPMotor.CPMotor_InitMaster(CPMotor.MASTERMODULE.CP_CPCI7841_2CHONBOARD, Slot, Baud)
@@ -132,19 +132,19 @@ Public Class Form1
                 MessageBox.Show("CPMotor_AddMotor " & (i + 1).ToString & " Error " & ret.ToString)
                 ' This counts failed motors. A failed add or init skips that motor's later steps
                 ' but not the other motors.
-                val = val + 1
+                err = err + 1
             Else
                 ' CPMotor initial motor
                 ret = CPMotor.CPMotor_InitMotor(Slot, Id(i), 100)
                 If ret <> 0 Then
                     MessageBox.Show("CPMotor_InitMotor " & (i + 1).ToString & " Error " & ret.ToString)
-                    val = val + 1
+                    err = err + 1
                 Else
                     ' CPMotor interpolation initial
                     ret = CPMotor.CPMotor_IPInitial(Slot, Id(i))
                     If ret <> 0 Then
                         MessageBox.Show("CPMotor_IPInitial " & (i + 1).ToString & " Error " & ret.ToString)
-                        val = val + 1
+                        err = err + 1
                     End If
                 End If
             End If
@@ -152,7 +152,7 @@ Public Class Form1
 
         ' The settings are locked and polling starts only when every motor passes all three steps.
         ' After any failure the settings stay editable.
-        If val <> 0 Then
+        If err <> 0 Then
             Return
         End If
         MessageBox.Show("AddMotor and InitMotor OK")
@@ -229,20 +229,20 @@ Public Class Form1
     Private Sub timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timer1.Tick
         Dim i As UInt16
         Dim ret As UInt16
-        Dim controlword As Byte
-        Dim DeviceAssigned As Byte
+        Dim ready As Byte
+        Dim powerOn As Byte
         Dim Fault, Warning, targetReached As Byte
         Dim abnormal As UInt16
 
-        controlword = 0
-        DeviceAssigned = 0
+        ready = 0
+        powerOn = 0
         Fault = 0
         Warning = 0
         targetReached = 0
         abnormal = 0
 
         For i = 0 To 2
-            ret = CPMotor.CPMotor_MotorStatus(Slot, Id(i), controlword, DeviceAssigned, Fault, Warning, targetReached, abnormal)
+            ret = CPMotor.CPMotor_MotorStatus(Slot, Id(i), ready, powerOn, Fault, Warning, targetReached, abnormal)
             If ret = 0 Then
                 If i = 0 Then
                     If Fault Then
